@@ -42,9 +42,8 @@ Module mbas_ExcelOutputTest
 
         Dim str_temp As String = ""
 
-        ' A blank or whitespace-only name shows as untitled. A name that is Nothing fails here,
-        ' because Trim is called on it.
-        If strFileName.Trim() = "" Then
+        ' A name that is Nothing, blank or whitespace-only shows as untitled.
+        If strFileName Is Nothing OrElse strFileName.Trim() = "" Then
             str_temp = str_temp & "(無題)"
         Else
             str_temp = str_temp & strFileName
