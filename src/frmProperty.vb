@@ -91,7 +91,7 @@ Public Class frmProperty
                         objTxtProperty.Text = ""
                     Else
                         objTxtProperty.Visible = True
-                        objTxtProperty.Text = g_strValue(i + VScrollBar1.Value)
+                        objTxtProperty.Text = g_strEdit(i + VScrollBar1.Value)
                     End If
                 Case "lblBa"
                     objLblBase = objCtl
@@ -119,8 +119,11 @@ Public Class frmProperty
             txtProperty10.Validated, _
             txtProperty11.Validated
 
-        ' The row suffix plus the scroll offset maps this box to its field.
-        g_strEdit(CInt(Mid(sender.Name, sender.Name.Length - 1, 2)) + VScrollBar1.Value) = sender.text.ToString
+        ' The row suffix plus the scroll offset maps this box to its field. Hidden boxes past the
+        ' last field map to none (Mono validates them too when the form closes).
+        If sender.Visible Then
+            g_strEdit(CInt(Mid(sender.Name, sender.Name.Length - 1, 2)) + VScrollBar1.Value) = sender.text.ToString
+        End If
     End Sub
 
     Private Sub VScrollBar1_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles VScrollBar1.Scroll

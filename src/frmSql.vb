@@ -170,7 +170,7 @@ Public Class frmSql
             End If
         Next objMatch
         If strName.Count = 0 Then
-            MsgBox("SQLにパラメータ (@名前) がありません", vbExclamation, "パラメータ登録")
+            MsgBox("SQLにパラメータ (@名前) がありません", vbExclamation, "パラメータ")
             Exit Sub
         End If
 
