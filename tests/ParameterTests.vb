@@ -1,13 +1,5 @@
 Public Class ParameterTests
-    Inherits FormTest
-
-    Private ReadOnly m_objSql As frmSql
-    Private m_strCaption As List(Of String)
-
-    Public Sub New()
-        gfnc_logon()
-        m_objSql = gfnc_openForm(Of frmSql)()
-    End Sub
+    Inherits SqlFormTest
 
     ' パラメータ画面の 1 行目に入力して欄を離れる
     Private Shared Sub msub_edit(objProperty As frmProperty, strValue As String)

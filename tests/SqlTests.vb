@@ -1,13 +1,5 @@
 Public Class SqlTests
-    Inherits FormTest
-
-    Private ReadOnly m_objSql As frmSql
-    Private m_strCaption As List(Of String)
-
-    Public Sub New()
-        gfnc_logon()
-        m_objSql = gfnc_openForm(Of frmSql)()
-    End Sub
+    Inherits SqlFormTest
 
     <Fact>
     Public Sub Exec_PutsFieldNamesAndRowsIntoExcel_UpToRowMax()

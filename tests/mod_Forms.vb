@@ -85,3 +85,18 @@ Public MustInherit Class FormTest
         g_strFieldName = Nothing
     End Sub
 End Class
+
+''' <summary>
+''' ログオンして開いた SQL 画面のテストの基底
+''' </summary>
+Public MustInherit Class SqlFormTest
+    Inherits FormTest
+
+    Protected ReadOnly m_objSql As frmSql
+    Protected m_strCaption As List(Of String)
+
+    Protected Sub New()
+        gfnc_logon()
+        m_objSql = gfnc_openForm(Of frmSql)()
+    End Sub
+End Class
