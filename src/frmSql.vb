@@ -162,6 +162,7 @@ Public Class frmSql
         Dim strValue() As String
         Dim objMatch As System.Text.RegularExpressions.Match
         Dim i As Integer
+        Dim intOld As Integer
 
         ' SQL の @名前 を出現順に重複なく集める
         For Each objMatch In System.Text.RegularExpressions.Regex.Matches(txtSql.Text, "(?<![@\w])@(\w+)")
@@ -177,10 +178,8 @@ Public Class frmSql
         ' 同じ名前で登録済みの値は残す
         ReDim strValue(strName.Count - 1)
         For i = 0 To strName.Count - 1
-            strValue(i) = ""
-            If g_strFieldName IsNot Nothing AndAlso Array.IndexOf(g_strFieldName, strName(i)) >= 0 Then
-                strValue(i) = g_strValue(Array.IndexOf(g_strFieldName, strName(i)))
-            End If
+            intOld = If(g_strFieldName Is Nothing, -1, Array.IndexOf(g_strFieldName, strName(i)))
+            strValue(i) = If(intOld >= 0, g_strValue(intOld), "")
         Next i
         g_strFieldName = strName.ToArray()
         g_strValue = strValue
@@ -193,11 +192,7 @@ Public Class frmSql
 
     Private Sub cmdVbSource_Click(sender As System.Object, e As System.EventArgs) Handles cmdVbSource.Click
         ' 選択範囲がなければ全体
-        If txtSql.SelectedText = "" Then
-            g_strVbSource = mfnc_getVbSource(txtSql.Text)
-        Else
-            g_strVbSource = mfnc_getVbSource(txtSql.SelectedText)
-        End If
+        g_strVbSource = mfnc_getVbSource(If(txtSql.SelectedText = "", txtSql.Text, txtSql.SelectedText))
         Dim objForm As New frmVbSource
         objForm.Show(Me)
     End Sub
