@@ -8,6 +8,7 @@ Partial Class frmLogon
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
+        If disposing Then RegKey.Close()
         MyBase.Dispose(disposing)
     End Sub
 

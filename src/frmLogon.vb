@@ -8,10 +8,10 @@ Public Class frmLogon
 
 #Region "変数"
     ''' <summary>
-    ''' Opened under LocalMachine, so the remembered values are shared by every user of the machine.
+    ''' Opened under CurrentUser, which every user may write, so each user keeps their own values.
     ''' </summary>
     Dim RegKey As RegistryKey = _
-        Registry.LocalMachine.CreateSubKey("Software\App")
+        Registry.CurrentUser.CreateSubKey("Software\App")
 #End Region
 
 #Region "列挙体"

@@ -7,6 +7,10 @@ Public Class frmProperty
     Private Sub frmProperty_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Dim i As Integer
 
+        If g_strFieldName Is Nothing Then
+            Exit Sub
+        End If
+
         ' This runs after either button, so edits the confirm button has not copied are dropped.
         For i = 0 To UBound(g_strFieldName)
             g_strEdit(i) = ""
@@ -120,8 +124,9 @@ Public Class frmProperty
             txtProperty11.Validated
 
         ' The row suffix plus the scroll offset maps this box to its field. Hidden boxes past the
-        ' last field map to none (Mono validates them too when the form closes).
-        If sender.Visible Then
+        ' last field, and all boxes when there are no fields, map to none (Mono validates them too
+        ' when the form closes).
+        If sender.Visible AndAlso g_strFieldName IsNot Nothing Then
             g_strEdit(CInt(Mid(sender.Name, sender.Name.Length - 1, 2)) + VScrollBar1.Value) = sender.text.ToString
         End If
     End Sub
@@ -133,9 +138,11 @@ Public Class frmProperty
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim i As Integer
         ' Copy before closing, because FormClosed clears the working copy.
-        For i = 0 To UBound(g_strFieldName)
-            g_strValue(i) = g_strEdit(i)
-        Next i
+        If g_strFieldName IsNot Nothing Then
+            For i = 0 To UBound(g_strFieldName)
+                g_strValue(i) = g_strEdit(i)
+            Next i
+        End If
         Me.Close()
     End Sub
 

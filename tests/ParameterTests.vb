@@ -50,6 +50,13 @@ Public Class ParameterTests
     Public Sub Parameters_NoneInSql_ShowsMessageAndOpensNothing()
         m_objSql.txtSql.Text = "SELECT 1"
         Assert.Equal({"パラメータ"}, gfnc_answerModals(Sub() m_objSql.cmdProperty.PerformClick()))
+
+        ' 項目名がないまま開いた画面も確定で閉じられる
+        g_strFieldName = Nothing
+        Dim objProperty As New frmProperty
+        objProperty.Show()
+        objProperty.Button1.PerformClick()
+        Assert.True(objProperty.IsDisposed)
     End Sub
 
     <Fact>
