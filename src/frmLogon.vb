@@ -100,7 +100,7 @@ Public Class frmLogon
         Else
             ' 表示行数
             If RegKey.GetValue("intRowMax_MySql") = Nothing Then
-                g_intRowMax = 65535
+                g_intRowMax = gcst_intRowMax
             Else
                 g_intRowMax = CInt(RegKey.GetValue("intRowMax_MySql"))
             End If
