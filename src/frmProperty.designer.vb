@@ -32,8 +32,8 @@ Partial Class frmProperty
         Me.txtProperty10 = New System.Windows.Forms.TextBox()
         Me.txtProperty11 = New System.Windows.Forms.TextBox()
         Me.txtProperty00 = New System.Windows.Forms.TextBox()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.cmdSet = New System.Windows.Forms.Button()
+        Me.cmdCancel = New System.Windows.Forms.Button()
         Me.lblNo00 = New System.Windows.Forms.Label()
         Me.lblNo01 = New System.Windows.Forms.Label()
         Me.lblNo02 = New System.Windows.Forms.Label()
@@ -175,25 +175,25 @@ Partial Class frmProperty
         Me.txtProperty00.Size = New System.Drawing.Size(192, 23)
         Me.txtProperty00.TabIndex = 0
         '
-        'Button1
+        'cmdSet
         '
-        Me.Button1.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button1.Location = New System.Drawing.Point(5, 314)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 13
-        Me.Button1.Text = "設定"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmdSet.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.cmdSet.Location = New System.Drawing.Point(5, 314)
+        Me.cmdSet.Name = "cmdSet"
+        Me.cmdSet.Size = New System.Drawing.Size(75, 23)
+        Me.cmdSet.TabIndex = 13
+        Me.cmdSet.Text = "設定"
+        Me.cmdSet.UseVisualStyleBackColor = True
         '
-        'Button2
+        'cmdCancel
         '
-        Me.Button2.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button2.Location = New System.Drawing.Point(377, 314)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 14
-        Me.Button2.Text = "キャンセル"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.cmdCancel.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.cmdCancel.Location = New System.Drawing.Point(377, 314)
+        Me.cmdCancel.Name = "cmdCancel"
+        Me.cmdCancel.Size = New System.Drawing.Size(75, 23)
+        Me.cmdCancel.TabIndex = 14
+        Me.cmdCancel.Text = "キャンセル"
+        Me.cmdCancel.UseVisualStyleBackColor = True
         '
         'lblNo00
         '
@@ -561,8 +561,8 @@ Partial Class frmProperty
         Me.Controls.Add(Me.lblNo02)
         Me.Controls.Add(Me.lblNo01)
         Me.Controls.Add(Me.lblNo00)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.cmdCancel)
+        Me.Controls.Add(Me.cmdSet)
         Me.Controls.Add(Me.txtProperty00)
         Me.Controls.Add(Me.txtProperty11)
         Me.Controls.Add(Me.txtProperty10)
@@ -608,8 +608,8 @@ Partial Class frmProperty
     Friend WithEvents txtProperty10 As System.Windows.Forms.TextBox
     Friend WithEvents txtProperty11 As System.Windows.Forms.TextBox
     Friend WithEvents txtProperty00 As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents cmdSet As System.Windows.Forms.Button
+    Friend WithEvents cmdCancel As System.Windows.Forms.Button
     Friend WithEvents lblNo00 As System.Windows.Forms.Label
     Friend WithEvents lblNo01 As System.Windows.Forms.Label
     Friend WithEvents lblNo02 As System.Windows.Forms.Label

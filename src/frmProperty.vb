@@ -135,7 +135,7 @@ Public Class frmProperty
         Call msub_setFieldName()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub cmdSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSet.Click
         Dim i As Integer
         ' Copy before closing, because FormClosed clears the working copy.
         If g_strFieldName IsNot Nothing Then
@@ -146,7 +146,7 @@ Public Class frmProperty
         Me.Close()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Me.Close()
     End Sub
 End Class

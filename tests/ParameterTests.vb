@@ -28,7 +28,7 @@ Public Class ParameterTests
                 Dim objProperty As frmProperty = objForm
                 strShown.AddRange({objProperty.lblFieldName00.Text, objProperty.lblFieldName01.Text, objProperty.txtProperty00.Text})
                 msub_edit(objProperty, "1")
-                objProperty.Button1.PerformClick()
+                objProperty.cmdSet.PerformClick()
             End Sub)
         Assert.Equal({"p", "q", ""}, strShown)
         Assert.Equal({"1", ""}, g_strValue)
@@ -38,7 +38,7 @@ Public Class ParameterTests
                 Dim objProperty As frmProperty = objForm
                 strShown.Add(objProperty.txtProperty00.Text)
                 msub_edit(objProperty, "9")
-                objProperty.Button2.PerformClick()
+                objProperty.cmdCancel.PerformClick()
             End Sub)
         Assert.Equal("1", strShown(3))
         Assert.Equal({"1", ""}, g_strValue)
@@ -55,7 +55,7 @@ Public Class ParameterTests
         g_strFieldName = Nothing
         Dim objProperty As New frmProperty
         objProperty.Show()
-        objProperty.Button1.PerformClick()
+        objProperty.cmdSet.PerformClick()
         Assert.True(objProperty.IsDisposed)
     End Sub
 
@@ -75,7 +75,7 @@ Public Class ParameterTests
                 strBack = objProperty.txtProperty00.Text
                 objProperty.txtProperty00.Focus()
                 objProperty.txtProperty01.Focus()
-                objProperty.Button1.PerformClick()
+                objProperty.cmdSet.PerformClick()
             End Sub)
         Assert.Equal("a13", strLast)
         Assert.Equal("x", strBack)
