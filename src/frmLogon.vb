@@ -24,9 +24,9 @@ Public Class frmLogon
             System.Reflection.Assembly.GetExecutingAssembly().Location)
     End Function
 
-    Private Sub cmdLogin_Click(sender As System.Object, e As System.EventArgs) Handles cmdLogon.Click
+    Private Sub cmdLogon_Click(sender As System.Object, e As System.EventArgs) Handles cmdLogon.Click
 
-        If msub_chkConnectString() Then
+        If mfnc_chkConnectString() Then
             frmSql.Show()
             Close()
         End If
@@ -41,7 +41,7 @@ Public Class frmLogon
     ''' Returns False after the message for the first empty field, and True only when all four are
     ''' filled.
     ''' </summary>
-    Private Function msub_chkConnectString(Optional strParCON As String = "") As Boolean
+    Private Function mfnc_chkConnectString(Optional strParCON As String = "") As Boolean
 
         Dim strTEXT As String
 
@@ -82,7 +82,7 @@ Public Class frmLogon
 
         ' Used only for display. For example, root, test and localhost give "root@test:localhost".
         g_strViewCON = g_strUID & "@" & g_strDBN & ":" & g_strSVR
-        msub_chkConnectString = True
+        mfnc_chkConnectString = True
 
     End Function
 #End Region
