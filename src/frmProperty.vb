@@ -127,7 +127,7 @@ Public Class frmProperty
         ' last field, and all boxes when there are no fields, map to none (Mono validates them too
         ' when the form closes).
         If sender.Visible AndAlso g_strFieldName IsNot Nothing Then
-            g_strEdit(CInt(Mid(sender.Name, sender.Name.Length - 1, 2)) + VScrollBar1.Value) = sender.text.ToString
+            g_strEdit(CInt(Mid(sender.Name, sender.Name.Length - 1, 2)) + VScrollBar1.Value) = sender.Text
         End If
     End Sub
 
