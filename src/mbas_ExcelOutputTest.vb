@@ -52,8 +52,8 @@ Module mbas_ExcelOutputTest
             str_temp = str_temp & " (編集)"
         End If
 
-        ' For example, an untitled edited window gives "(無題) (編集) - SQL to VB Source Output [ conn
-        ' ]".
+        ' For example, an untitled edited window gives
+        ' "(無題) (編集) - SQL to VB Source Output [ conn ]".
         str_temp = str_temp & " - " & strProgramName & " [ " & strConnect & " ]"
         objForm.Text = str_temp
 
